@@ -1,0 +1,58 @@
+Module Functions
+    Public Sub RefreshExplorer()
+        Dim proc As System.Diagnostics.Process()
+        Try
+            ' Kills every explorer process. Any exception ends the loop silently, so later
+            ' processes keep running.
+            proc = System.Diagnostics.Process.GetProcessesByName("explorer")
+            For Each p As System.Diagnostics.Process In proc
+                p.Kill()
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Each box must hold numeric text, because these comparisons convert it to Double. Textbox3 to
+    ''' Textbox6 only get an upper cap of 200.
+    ''' </summary>
+    Public Sub NumValCheck()
+        If Form1.Textbox3.Text > 200 Then
+            Form1.Textbox3.Text = 200
+        End If
+        If Form1.Textbox4.Text > 200 Then
+            Form1.Textbox4.Text = 200
+        End If
+        If Form1.Textbox5.Text > 200 Then
+            Form1.Textbox5.Text = 200
+        End If
+        If Form1.Textbox6.Text > 200 Then
+            Form1.Textbox6.Text = 200
+        End If
+        If Form1.Textbox1.Text > 500 Then
+            Form1.Textbox1.Text = 500
+        Else
+            If Form1.Textbox1.Text < 10 Then
+                Form1.Textbox1.Text = 10
+            End If
+        End If
+        If Form1.Textbox2.Text > 500 Then
+            Form1.Textbox2.Text = 500
+        Else
+            If Form1.Textbox2.Text < 10 Then
+                Form1.Textbox2.Text = 10
+            End If
+        End If
+        ' Runs after both clamps, so Textbox2 stays within 10..500 and never exceeds Textbox1. For
+        ' example, 300 and 450 give 300.
+        If CDbl(Form1.Textbox2.Text) > CDbl(Form1.Textbox1.Text) Then
+            Form1.Textbox2.Text = Form1.Textbox1.Text
+        End If
+        If Form1.Textbox7.Text > 250 Then
+            Form1.Textbox7.Text = 250
+        Else
+            If Form1.Textbox7.Text < 15 Then
+                Form1.Textbox7.Text = 15
+            End If
+        End If
+    End Sub
+End Module
