@@ -1,15 +1,14 @@
 Module Functions
     Public Sub RefreshExplorer()
         Dim proc As System.Diagnostics.Process()
-        Try
-            ' Kills every explorer process. Any exception ends the loop silently, so later
-            ' processes keep running.
-            proc = System.Diagnostics.Process.GetProcessesByName("explorer")
-            For Each p As System.Diagnostics.Process In proc
+        ' Kills every explorer process. One that can't be ended is skipped, so the rest still end.
+        proc = System.Diagnostics.Process.GetProcessesByName("explorer")
+        For Each p As System.Diagnostics.Process In proc
+            Try
                 p.Kill()
-            Next
-        Catch ex As Exception
-        End Try
+            Catch ex As Exception
+            End Try
+        Next
     End Sub
     ''' <summary>
     ''' Each box must hold numeric text, because these comparisons convert it to Double. Textbox3 to
