@@ -11,10 +11,13 @@ Module Functions
         Next
     End Sub
     ''' <summary>
-    ''' Each box must hold numeric text, because these comparisons convert it to Double. Textbox3 to
-    ''' Textbox6 only get an upper cap of 200.
+    ''' These comparisons convert each box to Double, so a box left empty or holding pasted non-numeric
+    ''' text is set to 0 first. Textbox3 to Textbox6 only get an upper cap of 200.
     ''' </summary>
     Public Sub NumValCheck()
+        For Each box As NumericTextbox In {Form1.Textbox1, Form1.Textbox2, Form1.Textbox3, Form1.Textbox4, Form1.Textbox5, Form1.Textbox6, Form1.Textbox7}
+            If Not IsNumeric(box.Text) Then box.Text = 0
+        Next
         If Form1.Textbox3.Text > 200 Then
             Form1.Textbox3.Text = 200
         End If

@@ -39,6 +39,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ApplyTakesEmptyOrPastedTextAsZero()
+        Assert.Equal({"10", "10", "0", "0", "0", "0", "15"}, Apply("", "", "", "abc", "", "", ""))
+    End Sub
+
+    <Fact>
     Public Sub ApplyKeepsTextbox2UnderTextbox1()
         Assert.Equal("300", Apply("300", "450", "0", "0", "0", "0", "15")(1))
     End Sub
