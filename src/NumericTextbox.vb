@@ -1,6 +1,6 @@
 Public Class NumericTextbox
     Inherits System.Windows.Forms.TextBox
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub NumericTextbox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Backspace must pass so digits can be deleted. Every other non-digit key is rejected.
         If e.KeyChar = ChrW(Keys.Back) Then
             e.Handled = False
