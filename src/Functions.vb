@@ -1,9 +1,7 @@
 Module Functions
     Public Sub RefreshExplorer()
-        Dim proc As System.Diagnostics.Process()
         ' Kills every explorer process. One that can't be ended is skipped, so the rest still end.
-        proc = System.Diagnostics.Process.GetProcessesByName("explorer")
-        For Each p As System.Diagnostics.Process In proc
+        For Each p As System.Diagnostics.Process In System.Diagnostics.Process.GetProcessesByName("explorer")
             Try
                 p.Kill()
             Catch ex As Exception
